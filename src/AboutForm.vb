@@ -12,4 +12,8 @@ Public NotInheritable Class AboutForm
 
     End Sub
 
+    Public Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+
 End Class

@@ -182,4 +182,11 @@ Partial Friend NotInheritable Class CalculatorForm
     Friend WithEvents mnuconstants As System.Windows.Forms.MenuItem
     Public MenuBar As System.Windows.Forms.MainMenu
     Friend WithEvents richtxt_readout As System.Windows.Forms.RichTextBox
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Name = "CalculatorForm"
+        Me.Text = "Scientific calculator"
+    End Sub
 End Class

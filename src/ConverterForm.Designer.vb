@@ -12,14 +12,14 @@ Partial Class ConverterForm
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents cmb_unitsgroup As System.Windows.Forms.ComboBox
+    Friend WithEvents _categoryComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents cmb_covertlist As System.Windows.Forms.ComboBox
-    Friend WithEvents txt_unitvalue As System.Windows.Forms.TextBox
+    Friend WithEvents _valueTextBox As System.Windows.Forms.TextBox
     Friend WithEvents btn_result As System.Windows.Forms.Button
     Friend WithEvents lbl_result As System.Windows.Forms.Label
-    Friend WithEvents txtconvert As System.Windows.Forms.TextBox
-    Friend WithEvents cmb_unitslist1 As System.Windows.Forms.ComboBox
-    Friend WithEvents cmd_unitsgroupadd As System.Windows.Forms.ComboBox
+    Friend WithEvents _factorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents _unitComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents _categoryInput As System.Windows.Forms.ComboBox
 
     Private ganfile As System.Windows.Forms.ToolStripMenuItem
     Private convertFiles As System.Windows.Forms.ToolStripMenuItem
@@ -79,5 +79,42 @@ Partial Class ConverterForm
     Friend _swapUnitsButton As System.Windows.Forms.Button
     Public _footerLabel As System.Windows.Forms.Label
     Friend _closeButton As System.Windows.Forms.Button
+
+    'Windows 窗体设计器所必需的
+    Private Sub InitializeComponent()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me._contentPanel = New System.Windows.Forms.Panel()
+        Me.locationPanel = New System.Windows.Forms.Panel()
+        Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(464, 24)
+        Me.MenuStrip1.TabIndex = 0
+        '
+        '_contentPanel
+        '
+        Me._contentPanel.Name = "_contentPanel"
+        Me._contentPanel.TabIndex = 1
+        '
+        'locationPanel
+        '
+        Me.locationPanel.Name = "locationPanel"
+        Me.locationPanel.TabIndex = 2
+        '
+        'ConverterForm
+        '
+        Me.ClientSize = New System.Drawing.Size(464, 321)
+        Me.Controls.Add(Me._contentPanel)
+        Me.Controls.Add(Me.locationPanel)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "ConverterForm"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
 
 End Class

@@ -153,7 +153,7 @@ Public Module Program
         Return New OleDbCommand(sql, Connection)
     End Function
 
-    Public Function CreateDataAdapter(ByVal sql As String) As System.Data.IDbCommand
+    Public Function CreateDataAdapter(ByVal sql As String) As System.Data.IDbDataAdapter
         Return CObj(New OleDbDataAdapter(sql, Connection))
     End Function
 
