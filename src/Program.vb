@@ -159,7 +159,7 @@ Public Module Program
 
     Public Sub LoadLookupData(ByVal key As String)
 
-        Dim converter As New ConverterForm
+        Dim converter As ConverterForm = MainWindow
 
         Dim connection As OleDbConnection
         Dim categoryAdapter As OleDb.OleDbDataAdapter

@@ -15,7 +15,7 @@ Public Module SharedState
 
     Public Sub SetControlsVisible(ByVal mode As Integer)
 
-        Dim converter As New ConverterForm
+        Dim converter As ConverterForm = Program.MainWindow
 
         With converter
             Select Case mode
@@ -44,12 +44,12 @@ Public Module SharedState
 
     Public Sub UpdateProduct(ByVal product As String)
 
-        Dim converter As New ConverterForm
+        Dim converter As ConverterForm = Program.MainWindow
 
         With converter
             Select Case product
                 Case StringResolver.ResolveString(-323203110)
-                    ._targetLabel.Text = Str(Multiply(Val(._valueTextBox.Text), Val(._footerLabel.Text)))
+                    ._targetLabel.Text = Str(Multiply(Val(._valueTextBox.Text), Val(._factorTextBox.Text)))
             End Select
 
         End With
