@@ -2,7 +2,7 @@ Public NotInheritable Class AboutForm2
 
     'About Form
     Public Sub ExitApplication(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Application.Exit()
+        End
     End Sub
 
     Public Sub OnTitleClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)

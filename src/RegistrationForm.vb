@@ -16,7 +16,7 @@ Public NotInheritable Class RegistrationForm
 
     Public Sub ValidateKeyAndRegister(ByVal sender As Object, ByVal e As EventArgs)
         ' Both sides are upper-cased, so the key match ignores case.
-        If TextBox1.Text.ToUpper() = Program.LicenseStatus.ToUpper() Then
+        If TextBox1.Text.ToUpper() = Program.ExpectedKey.ToUpper() Then
             SharedState.RegistryPath = StringResolver.ResolveString(-323199919) & Program.ProductName
             Try
                 ' OpenSubKey returns Nothing when the key is missing; the first SetValue then
