@@ -196,8 +196,9 @@ Public Module Program
 
                     categoryName = ._categoryInput.Text.ToUpper
 
-                    sql = StringResolver.ResolveString(-323206718) & categoryName & StringResolver.ResolveString(-323206257) & -1 & StringResolver.ResolveString(-323195941)
+                    sql = StringResolver.ResolveString(-323206718) & StringResolver.ResolveString(-323206257) & -1 & StringResolver.ResolveString(-323195941)
                     idCommand = New OleDb.OleDbCommand(sql, connection)
+                    idCommand.Parameters.AddWithValue("?", categoryName)
 
                     idCommand.Connection.Open()
 

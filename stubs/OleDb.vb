@@ -85,6 +85,13 @@ Namespace System.Data.OleDb
             Return _command.ExecuteScalar()
         End Function
 
+        ' SQLite binds each ? in the order the parameters were added, as OleDb does.
+        Public Shadows ReadOnly Property Parameters As SqliteParameterCollection
+            Get
+                Return _command.Parameters
+            End Get
+        End Property
+
         Protected Overrides Function CreateDbParameter() As DbParameter
             Return _command.CreateParameter()
         End Function

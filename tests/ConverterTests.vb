@@ -33,6 +33,8 @@ Public Class ConverterTests
     Public Sub AnUnknownCategoryListsNoUnitsAndAnEmptyValueConvertsToZero()
         EnterCategory("no such category")
         Assert.Equal(0, _window._unitComboBox.Items.Count)
+        EnterCategory("it's")
+        Assert.Equal(0, _window._unitComboBox.Items.Count)
         _window._valueTextBox.Text = ""
         _window.OnConvertClicked(Nothing, EventArgs.Empty)
         Assert.Equal(0, Val(_window._targetLabel.Text))
