@@ -201,19 +201,22 @@ Public Module Program
                     idCommand.Parameters.AddWithValue("?", categoryName)
 
                     idCommand.Connection.Open()
+                    Try
 
-                    idReader = idCommand.ExecuteReader()
+                        idReader = idCommand.ExecuteReader()
 
-                    Do While idReader.Read()
-                        If idReader.IsDBNull(0) Then
+                        Do While idReader.Read()
+                            If idReader.IsDBNull(0) Then
 
-                        Else
-                            categoryId = idReader.Item(0)
-                        End If
-                    Loop
+                            Else
+                                categoryId = idReader.Item(0)
+                            End If
+                        Loop
 
-                    idReader.Close()
-                    idCommand.Connection.Close()
+                        idReader.Close()
+                    Finally
+                        idCommand.Connection.Close()
+                    End Try
 
                     sql = StringResolver.ResolveString(-323206784) & categoryId
 
@@ -232,20 +235,23 @@ Public Module Program
                     factorCommand = New OleDb.OleDbCommand(sql, connection)
 
                     factorCommand.Connection.Open()
+                    Try
 
-                    factorReader = factorCommand.ExecuteReader()
+                        factorReader = factorCommand.ExecuteReader()
 
-                    Do While factorReader.Read()
+                        Do While factorReader.Read()
 
-                        If factorReader.IsDBNull(0) Then
+                            If factorReader.IsDBNull(0) Then
 
-                        Else
-                            ._factorTextBox.Text = factorReader.Item(0)
-                        End If
-                    Loop
+                            Else
+                                ._factorTextBox.Text = factorReader.Item(0)
+                            End If
+                        Loop
 
-                    factorReader.Close()
-                    factorCommand.Connection.Close()
+                        factorReader.Close()
+                    Finally
+                        factorCommand.Connection.Close()
+                    End Try
 
             End Select
         End With
