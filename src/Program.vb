@@ -69,7 +69,7 @@ Public Module Program
                 DefaultName = StringResolver.ResolveString(-323214508)
                 UserName = StringResolver.ResolveString(-323214533)
                 _registryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(SharedState.RegistryPath, True)
-                InstallDate = _registryKey.GetValue(StringResolver.ResolveString(-323214543), CDate(DateTime.Today))
+                InstallDate = _registryKey.GetValue(StringResolver.ResolveString(-323214543), DateTime.Today)
                 RegisteredName = _registryKey.GetValue(StringResolver.ResolveString(-323213371), DefaultName)
                 RegisteredCompany = _registryKey.GetValue(StringResolver.ResolveString(-323214553), UserName)
                 UsageCount = _registryKey.GetValue(StringResolver.ResolveString(-323214575), StringResolver.ResolveString(-323198579))
@@ -115,8 +115,7 @@ Public Module Program
                             End
                         End Try
                         DisplayDate = InstallDate
-                        Dim str As String = DisplayDate
-                        aboutDialog._expiryLabel.Text = str
+                        aboutDialog._expiryLabel.Text = DisplayDate
                         aboutDialog.ShowDialog()
                         MainWindow.ShowDialog()
                     Case True
@@ -154,7 +153,7 @@ Public Module Program
     End Function
 
     Public Function CreateDataAdapter(ByVal sql As String) As System.Data.IDbDataAdapter
-        Return CObj(New OleDbDataAdapter(sql, Connection))
+        Return New OleDbDataAdapter(sql, Connection)
     End Function
 
     Public Sub LoadLookupData(ByVal key As String)
