@@ -158,8 +158,6 @@ Public Module Program
 
     Public Sub LoadLookupData(ByVal key As String)
 
-        Dim converter As ConverterForm = MainWindow
-
         Dim connection As OleDbConnection
         Dim categoryAdapter As OleDb.OleDbDataAdapter
         Dim unitAdapter As OleDb.OleDbDataAdapter
@@ -175,9 +173,8 @@ Public Module Program
         Dim idReader As OleDb.OleDbDataReader
         Dim factorReader As OleDb.OleDbDataReader
         Dim sql As String
-        Dim upperKey As String = key.ToUpper()
-        With converter
-            Select Case upperKey
+        With MainWindow
+            Select Case key.ToUpper()
                 Case StringResolver.ResolveString(-323203110)
 
                     sql = StringResolver.ResolveString(-323206201)

@@ -15,9 +15,7 @@ Public Module SharedState
 
     Public Sub SetControlsVisible(ByVal mode As Integer)
 
-        Dim converter As ConverterForm = Program.MainWindow
-
-        With converter
+        With Program.MainWindow
             Select Case mode
                 Case 1
                     ._convertButton.Visible = False
@@ -42,12 +40,10 @@ Public Module SharedState
         End With
     End Sub
 
-    Public Sub UpdateProduct(ByVal product As String)
+    Public Sub UpdateProduct(ByVal key As String)
 
-        Dim converter As ConverterForm = Program.MainWindow
-
-        With converter
-            Select Case product
+        With Program.MainWindow
+            Select Case key
                 Case StringResolver.ResolveString(-323203110)
                     ._targetLabel.Text = Str(Multiply(Val(._valueTextBox.Text), Val(._factorTextBox.Text)))
             End Select
