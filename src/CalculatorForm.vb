@@ -5,7 +5,7 @@ Friend NotInheritable Class CalculatorForm
    Dim number As Short
    Dim num As Short
    Dim power As Short
-   Dim Id As Short
+   Dim pendingOperator As Short
    Dim cc_id As Short
    Dim based As Short
    Dim menus() As Array
@@ -14,7 +14,7 @@ Friend NotInheritable Class CalculatorForm
    Dim buffer As Double
    Dim oldbuffer As Double
    Dim mem1, mem2, mem3, mem4, memu As Double
-   Dim itemp As Double
+   Dim readoutValue As Double
    Dim lcc_id As Short
    Dim lnum As Short
    Dim lPower As Short
@@ -36,11 +36,11 @@ Friend NotInheritable Class CalculatorForm
    Dim cbal As Double
    Dim ctime As Double
    Dim btime As Double
-   Dim retval As Boolean
+   Dim startsNewEntry As Boolean
    Dim degon As Boolean
    Dim copycalc As Boolean
    Dim RegVal As Boolean
-   Dim crp As Boolean
+   Dim afterOperator As Boolean
    Dim licarray() As String
    Dim old_x As Short
    Dim old_y As Short
@@ -69,17 +69,17 @@ Friend NotInheritable Class CalculatorForm
       InitializeComponent()
    End Sub
 
-   ' The readout shows itemp in the format chosen with Fix (Program.SelectedOption), in scientific
+   ' The readout shows the value in the format chosen with Fix (Program.SelectedOption), in scientific
    ' notation where that format would round it to 0 or it is too long; the next digit starts a new entry.
    Private Sub ShowValue(ByVal value As Double)
-      itemp = value
-      retval = True
-      crp = False
+      readoutValue = value
+      startsNewEntry = True
+      afterOperator = False
       If Double.IsNaN(value) OrElse Double.IsInfinity(value) Then
          Readout.Text = "Error"
-         itemp = 0
+         readoutValue = 0
          buffer = 0
-         Id = 0
+         pendingOperator = 0
       Else
          Readout.Text = Format(value, Program.SelectedOption)
          If value <> 0 AndAlso (Val(Readout.Text) = 0 OrElse Math.Abs(value) >= 1.0E+15) Then Readout.Text = Format(value, Program.SelectedOption & "E+0")
@@ -90,43 +90,43 @@ Friend NotInheritable Class CalculatorForm
          _Number_3.Click, _Number_4.Click, _Number_5.Click, _Number_6.Click, _Number_7.Click, _Number_8.Click, _Number_9.Click,
          mnunumzero.Click, mnunumone.Click, mnunumtwo.Click, mnunumthree.Click, mnunumfour.Click, mnufive.Click, mnunumsix.Click,
          mnunumseven.Click, mnunumeight.Click, mnunumnine.Click
-      If retval OrElse Readout.Text = "0" Then Readout.Text = ""
+      If startsNewEntry OrElse Readout.Text = "0" Then Readout.Text = ""
       Readout.Text &= Strings.Right(sender.Text, 1)
-      itemp = Val(Readout.Text)
-      retval = False
-      crp = False
+      readoutValue = Val(Readout.Text)
+      startsNewEntry = False
+      afterOperator = False
    End Sub
 
    Private Sub DecimalClick(ByVal sender As Object, ByVal e As EventArgs) Handles Decimal_Renamed.Click
-      If retval Then Readout.Text = "0"
+      If startsNewEntry Then Readout.Text = "0"
       If Not Readout.Text.Contains(".") Then Readout.Text &= "."
-      retval = False
-      crp = False
+      startsNewEntry = False
+      afterOperator = False
    End Sub
 
-   ' + - x / = and y^x: the pending operation (Id) is done with the left operand (buffer) and the
+   ' + - x / = and y^x: the pending operation is done with the left operand (buffer) and the
    ' readout, left to right; an operator right after another one replaces it.
    Private Sub OperatorClick(ByVal sender As Object, ByVal e As EventArgs) Handles _Operator_0.Click, _Operator_1.Click,
          _Operator_2.Click, _Operator_3.Click, _Operator_4.Click, ypx.Click, mnuplus.Click, mnuminus.Click, mnux.Click,
          mnudiv.Click, mnuequals.Click, mnupower.Click
-      If Not crp Then
-         Select Case Id
-            Case 0 : ShowValue(buffer + itemp)
-            Case 1 : ShowValue(buffer - itemp)
-            Case 2 : ShowValue(buffer * itemp)
-            Case 3 : ShowValue(buffer / itemp)
-            Case 5 : ShowValue(buffer ^ itemp)
-            Case Else : ShowValue(itemp)
+      If Not afterOperator Then
+         Select Case pendingOperator
+            Case 0 : ShowValue(buffer + readoutValue)
+            Case 1 : ShowValue(buffer - readoutValue)
+            Case 2 : ShowValue(buffer * readoutValue)
+            Case 3 : ShowValue(buffer / readoutValue)
+            Case 5 : ShowValue(buffer ^ readoutValue)
+            Case Else : ShowValue(readoutValue)
          End Select
-         buffer = itemp
+         buffer = readoutValue
       End If
-      Id = sender.Tag
-      crp = True
+      pendingOperator = sender.Tag
+      afterOperator = True
    End Sub
 
    Private Sub CancelClick(ByVal sender As Object, ByVal e As EventArgs) Handles Cancel.Click
       buffer = 0
-      Id = 0
+      pendingOperator = 0
       ShowValue(0)
    End Sub
 
@@ -135,19 +135,19 @@ Friend NotInheritable Class CalculatorForm
    End Sub
 
    Private Sub SignClick(ByVal sender As Object, ByVal e As EventArgs) Handles _Operator_5.Click
-      ShowValue(-itemp)
+      ShowValue(-readoutValue)
    End Sub
 
    Private Sub PercentClick(ByVal sender As Object, ByVal e As EventArgs) Handles _Operator_6.Click, mnupercent.Click
-      ShowValue(itemp / 100)
+      ShowValue(readoutValue / 100)
    End Sub
 
    Private Sub SqrtClick(ByVal sender As Object, ByVal e As EventArgs) Handles sqrt.Click, mnusqrt.Click
-      ShowValue(Math.Sqrt(itemp))
+      ShowValue(Math.Sqrt(readoutValue))
    End Sub
 
    Private Sub SquareClick(ByVal sender As Object, ByVal e As EventArgs) Handles sqr.Click, mnusqr.Click
-      ShowValue(itemp * itemp)
+      ShowValue(readoutValue * readoutValue)
    End Sub
 
    Private Sub PiClick(ByVal sender As Object, ByVal e As EventArgs) Handles ccpi.Click
@@ -155,37 +155,37 @@ Friend NotInheritable Class CalculatorForm
    End Sub
 
    Private Sub ReciprocalClick(ByVal sender As Object, ByVal e As EventArgs) Handles mnuoneon.Click
-      ShowValue(1 / itemp)
+      ShowValue(1 / readoutValue)
    End Sub
 
    Private Sub FactorialClick(ByVal sender As Object, ByVal e As EventArgs) Handles mnuxfact.Click
-      Dim result As Double = If(itemp >= 0 AndAlso itemp = Math.Floor(itemp), 1, Double.NaN)
-      For factor As Integer = 2 To CInt(Math.Min(itemp, 171))
+      Dim result As Double = If(readoutValue >= 0 AndAlso readoutValue = Math.Floor(readoutValue), 1, Double.NaN)
+      For factor As Integer = 2 To CInt(Math.Min(readoutValue, 171))
          result *= factor
       Next
       ShowValue(result)
    End Sub
 
    Private Sub LogClick(ByVal sender As Object, ByVal e As EventArgs) Handles mnulog.Click
-      ShowValue(Math.Log10(itemp))
+      ShowValue(Math.Log10(readoutValue))
    End Sub
 
    Private Sub NaturalLogClick(ByVal sender As Object, ByVal e As EventArgs) Handles mnunatlog.Click
-      ShowValue(Math.Log(itemp))
+      ShowValue(Math.Log(readoutValue))
    End Sub
 
    Private Sub ExpClick(ByVal sender As Object, ByVal e As EventArgs) Handles mnuexpx.Click
-      ShowValue(Math.Exp(itemp))
+      ShowValue(Math.Exp(readoutValue))
    End Sub
 
    Private Sub PowerOfTenClick(ByVal sender As Object, ByVal e As EventArgs) Handles mnupow10.Click
-      ShowValue(10 ^ itemp)
+      ShowValue(10 ^ readoutValue)
    End Sub
 
    ' sin, cos, tan (Tag 0, 1, 2): circular in degrees or radians, or hyperbolic; inverse once after Inv.
    Private Sub TrigClick(ByVal sender As Object, ByVal e As EventArgs) Handles ccsin.Click, cccos.Click, ttan.Click,
          mnusinx.Click, mnucosx1.Click, mnutan.Click
-      Dim x As Double = itemp
+      Dim x As Double = readoutValue
       Dim unit As Double = If(degon, Math.PI / 180, 1)
       Dim results As Double()
       If inv.Visible And hyp.Visible Then
@@ -217,10 +217,10 @@ Friend NotInheritable Class CalculatorForm
    End Sub
 
    Private Sub MemoryStoreClick(ByVal sender As Object, ByVal e As EventArgs) Handles mnumem1.Click, mnumem2.Click, mnumem3.Click, mnumem4.Click
-      If sender Is mnumem1 Then mem1 = itemp : m1lab.Visible = True
-      If sender Is mnumem2 Then mem2 = itemp : m2lab.Visible = True
-      If sender Is mnumem3 Then mem3 = itemp : m3lab.Visible = True
-      If sender Is mnumem4 Then mem4 = itemp : m4lab.Visible = True
+      If sender Is mnumem1 Then mem1 = readoutValue : m1lab.Visible = True
+      If sender Is mnumem2 Then mem2 = readoutValue : m2lab.Visible = True
+      If sender Is mnumem3 Then mem3 = readoutValue : m3lab.Visible = True
+      If sender Is mnumem4 Then mem4 = readoutValue : m4lab.Visible = True
       lmem.Visible = True
    End Sub
 
@@ -254,11 +254,11 @@ Friend NotInheritable Class CalculatorForm
       Using selection As New SelectionForm
          selection.ShowDialog()
       End Using
-      ShowValue(itemp)
+      ShowValue(readoutValue)
    End Sub
 
    Private Sub ScientificClick(ByVal sender As Object, ByVal e As EventArgs) Handles mnusci.Click
-      Readout.Text = Format(itemp, Program.SelectedOption & "E+0")
+      Readout.Text = Format(readoutValue, Program.SelectedOption & "E+0")
    End Sub
 
    Private Sub DoneClick(ByVal sender As Object, ByVal e As EventArgs) Handles ccdone.Click, mnuexit.Click
